@@ -106,6 +106,11 @@ Public Class clsLubricantes
     Property Pesos As Decimal
 End Class
 
+Public Class clsAditivos
+    Property Unidades As Integer
+    Property Pesos As Decimal
+End Class
+
 ''' <summary>
 ''' Esta clase contiene los datos de la estructura 'clsRecepcionesCompras'
 ''' </summary>

@@ -22,7 +22,7 @@ Partial Class frmAditivos
     'No lo modifique con el editor de código.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.RgPivotTable1 = New RG.Functions.RGPivotTable()
+        Me.RgPivotTable1 = New ObroTo.RGPivotTable()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
@@ -135,7 +135,7 @@ Partial Class frmAditivos
         Me.ResumeLayout(False)
 
     End Sub
-    Friend WithEvents RgPivotTable1 As RG.Functions.RGPivotTable
+    Friend WithEvents RgPivotTable1 As ObroTo.RGPivotTable
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label

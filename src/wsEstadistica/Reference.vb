@@ -1873,4 +1873,15 @@ Namespace wsEstadistica
         End Property
     End Class
     
+    ''' <summary>
+    ''' The comparison of a clsAlerta. The numbers are the Tipo values of ObtenerTiposAlertas.
+    ''' </summary>
+    Public Enum TipoAlerta
+        Igual = 1
+        Mayor = 2
+        Menor = 3
+        MayorIgual = 4
+        MenorIgual = 5
+    End Enum
+    
 End Namespace
