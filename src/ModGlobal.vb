@@ -15,7 +15,7 @@ Public Module ModGlobal
         Catch ex As Exception
             Conexion = False
         End Try
-        Procesos = New clsProcesos(IO.Path.Combine(Application.StartupPath, "Conexion.txt"))
+        Procesos = New clsProcesos(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Conexion.txt"))
     End Sub
 
     Public Sub Main()

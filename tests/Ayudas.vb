@@ -18,7 +18,7 @@ Module Ayudas
 
     ''' <summary>
     ''' The texts of the message boxes answered while Accion ran. Each message box is answered Yes,
-    ''' each file dialog OK with the file name it already holds.
+    ''' each file dialog with its accept button, on the file name it already holds.
     ''' </summary>
     Function Responder(ByVal Accion As Action) As List(Of String)
         Dim Textos As New List(Of String)
@@ -29,8 +29,8 @@ Module Ayudas
                                    If f.GetType.Name = "MessageBoxForm" Then
                                        Textos.Add(f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
                                        f.DialogResult = DialogResult.Yes
-                                   Else
-                                       f.DialogResult = DialogResult.OK
+                                   ElseIf f.AcceptButton IsNot Nothing Then
+                                       f.AcceptButton.PerformClick()
                                    End If
                                Next
                            End Sub
