@@ -5,8 +5,8 @@ Public Class frmAlertas
     Inherits Form
 
     Private Configuracion As wsEstadistica.clsConfiguracion
-    Private Panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
-    Private WithEvents btnGuardar As New Button With {.Text = "GUARDAR", .Dock = DockStyle.Bottom}
+    Friend Panel As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True}
+    Friend WithEvents btnGuardar As New Button With {.Text = "GUARDAR", .Dock = DockStyle.Bottom}
 
     Public Sub New()
         Text = "Alertas"

@@ -54,6 +54,13 @@ Module Ayudas
         Return Objeto.GetType.GetField(Nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Objeto)
     End Function
 
+    ''' <summary>
+    ''' The values of one column of a grid's rows, the new-row placeholder left out.
+    ''' </summary>
+    Function Columna(ByVal Grid As DataGridView, ByVal Indice As Object) As Object()
+        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(Indice).Value).ToArray
+    End Function
+
     Function Controles(Of T As Control)(ByVal Padre As Control) As List(Of T)
         Dim Lista As New List(Of T)
         For Each c As Control In Padre.Controls

@@ -16,10 +16,6 @@ Public Class CapturaTests
         Return f
     End Function
 
-    Private Function Columna(ByVal Grid As DataGridView, ByVal Indice As Integer) As Object()
-        Return Grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(Indice).Value).ToArray
-    End Function
-
     <Fact>
     Sub Consultar_LeeElDiaDeLaBase_YGuardar_LoEnviaUnaVezYCierra()
         Dim f = Consultar(#12/10/2026#)

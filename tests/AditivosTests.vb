@@ -1,0 +1,22 @@
+Public Class AditivosTests
+    Sub New()
+        UsarServicioLocal()
+    End Sub
+
+    <Fact>
+    Sub Consultar_PivoteaLosDiasEnColumnasConUnBloquePorEstacion()
+        Using f As New frmAditivos
+            f.Show()
+            f.ComboBox1.SelectedValue = "12"
+            f.TextBox1.Text = "2026"
+            f.Button1.PerformClick()
+            Dim Grid = f.RgPivotTable1.DataGridView1
+            Dim Etiquetas = Columna(Grid, 0).Cast(Of String).ToList
+            Dim i = Etiquetas.IndexOf("Monterrey")
+            Assert.Equal({"Monterrey", "Aditivos", "Aditivos_Pesos", "Lubricantes", "Lubricantes_Pesos"}, Etiquetas.Skip(i).Take(5))
+            Assert.Equal({"12", "8"}, {Grid.Rows(i + 1).Cells("1").Value, Grid.Rows(i + 1).Cells("2").Value})
+            Assert.Equal({"5", "0"}, {Grid.Rows(i + 3).Cells("1").Value, Grid.Rows(i + 3).Cells("2").Value})
+            Assert.Equal("570", Grid.Rows(Etiquetas.IndexOf("Veracruz") + 4).Cells("1").Value)
+        End Using
+    End Sub
+End Class
