@@ -86,6 +86,17 @@ Public Class RGGrid
         Next
     End Sub
 
+    ''' <summary>
+    ''' Mono's DataGridView raises no ColumnHeaderMouseDoubleClick, so there the grid raises it.
+    ''' </summary>
+    Protected Overrides Sub OnMouseDoubleClick(ByVal e As MouseEventArgs)
+        MyBase.OnMouseDoubleClick(e)
+        Dim hit = HitTest(e.X, e.Y)
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso hit.Type = DataGridViewHitTestType.ColumnHeader Then
+            OnColumnHeaderMouseDoubleClick(New DataGridViewCellMouseEventArgs(hit.ColumnIndex, -1, e.X - hit.ColumnX, e.Y - hit.RowY, e))
+        End If
+    End Sub
+
     Protected Overrides Sub OnCellMouseDown(ByVal e As DataGridViewCellMouseEventArgs)
         If e.RowIndex >= 0 Then
             Dim row As RGGridRow = Rows(e.RowIndex)

@@ -35,7 +35,8 @@ Public Class RevisionTests
             Assert.NotEqual(Color.Red, Fila(f, "2026-12-01", "Premium").Cells("DiferenciaLiq").Style.BackColor)
 
             Dim Col = f.RgGrid1.Columns("Producto").Index
-            Llamar(f, "RgGrid1_ColumnHeaderMouseDoubleClick", f.RgGrid1, New DataGridViewCellMouseEventArgs(Col, -1, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+            Dim Encabezado = f.RgGrid1.GetColumnDisplayRectangle(Col, False)
+            Llamar(f.RgGrid1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, Encabezado.X + 5, Encabezado.Y + 5, 0))
             Dim Filas = f.RgGrid1.Rows.Cast(Of RGGridRow).ToList
             Dim Grupos = Filas.Where(Function(r) r.IsGroupRow).ToList
             Assert.Equal({"Diesel", "Magna", "Premium"}, Grupos.Select(Function(g) g.Group.Text))
