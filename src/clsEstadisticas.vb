@@ -16,7 +16,7 @@ Public Class clsEstadisticas
     Public Sub New(ByVal NoEstacion As Integer, Estacion As String, FechaVenta As Date, FechaEnvio As Date, Encargado As String, Fecha As Date, Optional Comentarios As String = "")
         With Estadistica
             .NoEstacion = NoEstacion
-            .FechaStr = Format(Now, "yyyyMMdd")
+            .FechaStr = Format(Fecha, "yyyyMMdd")
             .Estacion = Estacion
             .FechaVenta = FechaVenta
             .FechaEnvio = FechaEnvio

@@ -10,7 +10,7 @@ Public Class frmAlertas
 
     Public Sub New()
         Text = "Alertas"
-        ClientSize = New Size(600, 500)
+        ClientSize = New Size(620, 500)
         Controls.Add(Panel)
         Controls.Add(btnGuardar)
     End Sub

@@ -71,6 +71,7 @@ Public Class CapturaTests
         Dim Xml As New Xml.XmlDocument
         Xml.Load(Archivo)
         Assert.Equal("101", Xml.SelectSingleNode("/clsEstadistica/NoEstacion").InnerText)
+        Assert.Equal("20261210", Xml.SelectSingleNode("/clsEstadistica/FechaStr").InnerText)
         Assert.Equal({"5110.50", "11850.25", "3950.00"}, Xml.SelectNodes("/clsEstadistica/Ventas/clsVentas/Litros").Cast(Of Xml.XmlNode).Select(Function(n) n.InnerText))
         Assert.Equal("1140.00", Xml.SelectSingleNode("/clsEstadistica/Lubricantes/Pesos").InnerText)
     End Sub
