@@ -9,7 +9,8 @@ if [ -z "${DISPLAY:-}" ]; then
   Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
   export DISPLAY=:97; sleep 2
 fi
-runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+runner="$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 set +e
 (cd tests/bin/Debug/net48 && LANG=es_MX.UTF-8 MONO_IOMAP=all mono "$runner" ObroTo.Tests.dll -parallel none -xml /tmp/obroto-tests.xml)
 rc=$?
