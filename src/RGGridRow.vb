@@ -113,7 +113,7 @@ Public Class RGGridRow
         ' The open bounds 4 to 16 and Height-18 to Height-7 surround the icon box drawn in Paint.
         ' Only the first displayed column counts.
         isInXRange = x > rowRect.Left + 4 And x < rowRect.Left + 16
-        If Me.IsGroupRow And column.DisplayIndex = 0 And isInXRange And e.Y > rowRect.Height - 18 And e.Y < rowRect.Height - 7 Then
+        If Me.IsGroupRow And column.DisplayIndex = grid.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).Min(Function(c) c.DisplayIndex) And isInXRange And e.Y > rowRect.Height - 18 And e.Y < rowRect.Height - 7 Then
             Return True
         End If
         Return False

@@ -34,20 +34,20 @@ Public Class RevisionTests
             Assert.Equal(Color.Yellow, Magna2.Cells("DifInv").Style.BackColor)
             Assert.NotEqual(Color.Red, Fila(f, "2026-12-01", "Premium").Cells("DiferenciaLiq").Style.BackColor)
 
-            Dim Col = f.RgGrid1.Columns("Producto").Index
-            Dim Encabezado = f.RgGrid1.GetColumnDisplayRectangle(Col, False)
+            ' Grouping by the first column hides it; the icon then sits in the first column shown.
+            Dim Encabezado = f.RgGrid1.GetColumnDisplayRectangle(0, False)
             Llamar(f.RgGrid1, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, Encabezado.X + 5, Encabezado.Y + 5, 0))
             Dim Filas = f.RgGrid1.Rows.Cast(Of RGGridRow).ToList
             Dim Grupos = Filas.Where(Function(r) r.IsGroupRow).ToList
-            Assert.Equal({"Diesel", "Magna", "Premium"}, Grupos.Select(Function(g) g.Group.Text))
-            Assert.Equal({1, 2, 2}, Grupos.Select(Function(g) g.Group.ItemCount))
-            Assert.False(f.RgGrid1.Columns(Col).Visible)
+            Assert.Equal({"Golfo", "Norte"}, Grupos.Select(Function(g) g.Group.Text))
+            Assert.Equal({1, 4}, Grupos.Select(Function(g) g.Group.ItemCount))
+            Assert.False(f.RgGrid1.Columns(0).Visible)
             Assert.Equal(Color.Red, Fila(f, "2026-12-01", "Magna").Cells("DiferenciaLiq").Style.BackColor)
 
-            Dim Icono As New DataGridViewCellMouseEventArgs(0, Grupos(1).Index, 8, Grupos(1).Height - 12, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
+            Dim Icono As New DataGridViewCellMouseEventArgs(1, Grupos(1).Index, 8, Grupos(1).Height - 12, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0))
             Llamar(f.RgGrid1, "OnCellMouseDown", Icono)
             Assert.True(Grupos(1).Group.Collapsed)
-            Assert.Equal({True, False, False, True, True}, Filas.Where(Function(r) Not r.IsGroupRow).Select(Function(r) r.Visible))
+            Assert.Equal({True, False, False, False, False}, Filas.Where(Function(r) Not r.IsGroupRow).Select(Function(r) r.Visible))
             Llamar(f.RgGrid1, "OnCellMouseDown", Icono)
             Assert.True(Filas.All(Function(r) r.Visible))
         End Using
