@@ -56,7 +56,7 @@ Public Class Servicio
     End Function
 
     Public Function ListaEstaciones(ByVal Usuario As String) As Estacion()
-        Return Datos.Estaciones.Select(AddressOf AEstacion).ToArray
+        Return ListaEstaciones_Estadistica(Usuario, 0)
     End Function
 
     Public Function ListaZonas() As Estacion()
@@ -129,8 +129,9 @@ Public Class Servicio
             For Each e In Dias
                 For Each p In Productos(e)
                     Dim r As New clsResumen With {.Zona = NombreZona(Est.Zona), .NoEstacion = Est.NoEstacion, .NombreEstacion = Est.NombreEstacion, .Fecha = Dia(e).ToString("yyyy-MM-dd"), .IdProducto = p.Key, .Producto = p.Value}
-                    r.Compras = If(e.Compras, {}).Where(Function(x) x.IDProducto = p.Key).Sum(Function(x) x.Litros)
-                    r.Aumento = If(e.Compras, {}).Where(Function(x) x.IDProducto = p.Key).Sum(Function(x) x.Aumento)
+                    Dim Compras = If(e.Compras, {}).Where(Function(x) x.IDProducto = p.Key)
+                    r.Compras = Compras.Sum(Function(x) x.Litros)
+                    r.Aumento = Compras.Sum(Function(x) x.Aumento)
                     r.DifCompras = r.Aumento - r.Compras
                     r.Totalizador = If(e.Totalizadores, {}).Where(Function(x) x.IDProducto = p.Key).Sum(Function(x) x.Litros)
                     r.Ventas = If(e.Ventas, {}).Where(Function(x) x.IDProducto = p.Key).Sum(Function(x) x.Litros)
