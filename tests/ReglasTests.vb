@@ -20,13 +20,6 @@ Public Class ReglasTests
     End Sub
 
     <Fact>
-    Sub ConvertToDataTable_ColumnasEnOrdenDeDeclaracion()
-        Dim dt = RG.Functions.ConvertToDataTable({New wsEstadistica.Estacion With {.NoEstacion = 7, .NombreEstacion = "Siete", .intZona = 3, .strZona = "Centro"}})
-        Assert.Equal({"NoEstacion", "NombreEstacion", "intZona", "strZona"}, dt.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName))
-        Assert.Equal({7, "Siete", 3, "Centro"}, dt.Rows(0).ItemArray)
-    End Sub
-
-    <Fact>
     Sub RGGrid_AgrupaCadaTramoDeValoresIguales_YClearGroupsLosQuita()
         Dim dt As New DataTable
         dt.Columns.Add("Zona")

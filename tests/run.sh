@@ -1,12 +1,13 @@
 #!/usr/bin/env bash
 # Builds the program and its tests, starts MariaDB and the service stand-in (stubs/servicios.sh)
-# and Xvfb when there is no display, and runs the tests under Mono; ends with "N passed, N failed".
+# and Xvfb when there is no display (its id in /tmp/obroto-xvfb.pid), and runs the tests under Mono; ends with "N passed, N failed".
 set -e
 cd "$(dirname "$0")/.."
 dotnet build -v q -nologo tests/ObroTo.Tests.vbproj
 bash stubs/servicios.sh
 if [ -z "${DISPLAY:-}" ]; then
   Xvfb :97 -screen 0 1280x1024x24 >/dev/null 2>&1 &
+  echo $! > /tmp/obroto-xvfb.pid
   export DISPLAY=:97; sleep 2
 fi
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
