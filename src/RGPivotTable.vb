@@ -86,9 +86,10 @@ Public Class RGPivotTable
         'Obtengo las columnas amarillas que tendran separacion
         Dim arr As New List(Of Integer)
         'hago un grupo en array de numeros para ordenarlas y poder crear el datagrid-temp
-        arr.Add(0)
+        arr.Add(Integer.MinValue)
         ' Pivot values go into an Integer list, so they must convert to whole numbers. The leading
-        ' 0 becomes the label column "0".
+        ' Integer.MinValue names the label column, which no pivot value takes and the sort keeps
+        ' first, so a pivot value of 0 gets a column of its own.
         For Each row As DataRow In DataSource.Rows
             If Not arr.Contains(row(ColumnaPivote)) Then
                 arr.Add(row(ColumnaPivote))
@@ -97,7 +98,7 @@ Public Class RGPivotTable
 
         'Creo el Datagrid-Temp
         Dim datatemp As New DataTable
-        ' The sort is numeric. For example, values 10, 2, 1 give columns "0", "1", "2", "10".
+        ' The sort is numeric. For example, values 10, 2, 1 give the label column, then "1", "2", "10".
         arr.Sort()
         For Each a As String In arr
             datatemp.Columns.Add(a)

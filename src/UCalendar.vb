@@ -73,7 +73,11 @@ Public Class UCalendar
         ' The grid is hidden while the cells are rebuilt and shown again at the end.
         Me.base.Visible = False
 
-        ' Clearing also removes the weekday headers, so they are rebuilt in row 0 below.
+        ' Clearing also removes the weekday headers, so they are rebuilt in row 0 below. The old
+        ' days and headers are disposed, which lets go of their window handles.
+        For Each c As Control In Me.base.Controls.Cast(Of Control).ToArray
+            c.Dispose()
+        Next
         Me.base.Controls.Clear()
 
         Dim dom As New Label()

@@ -97,6 +97,7 @@ Public Class ctrEstaciones
         If encontro Then
             ListaControles.Remove(contor)
             panelcontroles.Controls.Remove(contor)
+            contor.Dispose()
         End If
     End Sub
 
@@ -104,6 +105,9 @@ Public Class ctrEstaciones
         RaiseEvent EstacionPresionada(CType(sender, ctrBotonEstacion))
     End Sub
     Public Sub QuitaEstaciones()
+        For Each contor As ctrBotonEstacion In ListaControles
+            contor.Dispose()
+        Next
         panelcontroles.Controls.Clear()
         ListaControles.Clear()
     End Sub

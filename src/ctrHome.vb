@@ -188,8 +188,9 @@ Public Class ctrHome
 
         Dim Pag As New HPagina
         Pag.FlowDirection = FlowDirection.TopDown
-        ' Page ids start at 1 and follow creation order. The Home button always selects page 1.
-        Pag.Name = ListaPaginas.Count + 1
+        ' Page ids start at 1 and follow creation order, one past the highest id in use, so a page
+        ' removed before never leaves its id to two pages. The Home button always selects page 1.
+        Pag.Name = ListaPaginas.Select(Function(p) CInt(p.Name)).DefaultIfEmpty(0).Max + 1
         Pag.Dock = DockStyle.Fill
         Pag.AutoScroll = True
         Pag.Visible = False
@@ -238,6 +239,7 @@ Public Class ctrHome
 
             ListaPaginas.Remove(PagEncontrada)
             panelControles.Controls.Remove(PagEncontrada)
+            PagEncontrada.Dispose()
             Filtro.Remove(id)
         End If
     End Sub
@@ -315,6 +317,7 @@ Public Class ctrHome
                 RaiseEvent CambioMes(CInt(cmbMes.SelectedValue))
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Monitor", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub
@@ -325,6 +328,7 @@ Public Class ctrHome
                 RaiseEvent CambioAnio(CInt(cmbanio.SelectedValue))
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Monitor", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
         End Try
     End Sub

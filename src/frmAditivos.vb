@@ -82,7 +82,11 @@ Public Class frmAditivos
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim dt As New DataTable
 
-        ' CInt throws if the year box is empty.
+        ' CInt would throw on an empty or non-numeric year, so such a year is only pointed out.
+        If Not IsNumeric(TextBox1.Text) Then
+            MessageBox.Show("Capture el año a consultar", "Aditivos", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
         dt = ConvertToDataTable(ws.ObtenerResumenAditivos(CInt(ComboBox1.SelectedValue), CInt(TextBox1.Text), strUsuario))
 
         RgPivotTable1.DataSource = dt

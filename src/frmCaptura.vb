@@ -366,6 +366,14 @@ Public Class frmCaptura
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' A failed query shows its error and locks the capture, so grids it left half-filled
+        ' can't be sent; the wait form then ends with Cancel.
+        If e.Error IsNot Nothing Then
+            Deshabilitar()
+            frm.DialogResult = Windows.Forms.DialogResult.Cancel
+            MessageBox.Show(e.Error.Message, "Captura", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         frm.Cerrar()
     End Sub
 

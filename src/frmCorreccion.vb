@@ -32,66 +32,66 @@ Public Class frmCorreccion
 
         Err = False
 
-        ' The stored statistic for the consulted date and station is removed before the new one is
-        ' built and sent, so the save replaces the whole record instead of merging with it. It
-        ' uses ValorFecha and ValorEstacion, the values captured when the data was consulted.
-        ws.EliminaEstadistica(Format(ValorFecha, "yyyyMMdd"), ValorEstacion)
-
         ' ComboBox1 and dtFecha are read here rather than ValorEstacion and ValorFecha. They still
         ' match because Habilitar disables both controls while the data is being edited.
         Dim Est As New clsCreaEstadistica(ComboBox1.SelectedValue, ComboBox1.Text, dtFecha.Value, dtFecha.Value, txtResponsable.Text, dtFecha.Value, txtComentarios.Text)
         With Est
-            ' In every loop, IsNewRow skips the editing placeholder row, which has no values.
-            For Each RowCom As DataGridViewRow In dgRecepciones.Rows
-                If Not RowCom.IsNewRow Then
-                    ' The cell values go in as the grid holds them, which is strings from the
-                    ' loaders or whatever the user typed. The 0 and True are fixed for every
-                    ' purchase.
-                    .AgregarCompra(RowCom.Cells("colFactura").Value, IDProducto(RowCom.Cells("colProducto").Value), RowCom.Cells("colProducto").Value, RowCom.Cells("colLitros").Value, RowCom.Cells("colTurno").Value, RowCom.Cells("colAumento").Value, RowCom.Cells("colFolio").Value, 0, True)
-                End If
-            Next
-            For Each RowVta As DataGridViewRow In dgVentas.Rows
-                If Not RowVta.IsNewRow Then
-                    .AgregarVenta(IDProducto(RowVta.Cells("colProductoVenta").Value), RowVta.Cells("colProductoVenta").Value, RowVta.Cells("colLitrosVenta").Value)
-                End If
-            Next
-            For Each RowDev As DataGridViewRow In dgDevoluciones.Rows
-                If Not RowDev.IsNewRow Then
-                    .AgregarDevolucion(IDProducto(RowDev.Cells("colProductoDev").Value), RowDev.Cells("colProductoDev").Value, RowDev.Cells("colLitrosDev").Value, RowDev.Cells("colPeticion").Value)
-                End If
-            Next
-            For Each RowInv As DataGridViewRow In dgInventario.Rows
-                If Not RowInv.IsNewRow Then
-                    .AgregarInventario(RowInv.Cells("colTanque").Value, IDProducto(RowInv.Cells("colProductoInv").Value), RowInv.Cells("colProductoInv").Value, RowInv.Cells("colLitrosInv").Value)
-                End If
-            Next
-            For Each RowTot As DataGridViewRow In dgTotalizador.Rows
-                If Not RowTot.IsNewRow Then
-                    .AgregarTotalizador(IDProducto(RowTot.Cells("colProductoTot").Value), RowTot.Cells("colProductoTot").Value, RowTot.Cells("colLitrosTot").Value)
-                End If
-            Next
-            For Each RowCo As DataGridViewRow In dgCompras.Rows
-                If Not RowCo.IsNewRow Then
-                    .AgregarRecepcionCompra(IDProducto(RowCo.Cells("colProductoCom").Value), RowCo.Cells("colProductoCom").Value, RowCo.Cells("colLitrosCom").Value, RowCo.Cells("colLitrosSig").Value)
-                End If
-            Next
-            ' Aditivos and lubricantes are only sent when Unidades has text. Pesos is passed as
-            ' typed, even if it is empty.
-            If Not txtUnidadesAditivos.Text = "" Then
-                .AgregarAditivosLubricantes(txtUnidadesAditivos.Text, txtPesosAditivos.Text, clsCreaEstadistica.Tipos.Aditivos)
-            End If
-            If Not txtUnidadesLubricantes.Text = "" Then
-                .AgregarAditivosLubricantes(txtUnidadesLubricantes.Text, txtPesosLubricantes.Text, clsCreaEstadistica.Tipos.Lubricantes)
-            End If
-            For Each RowAjus As DataGridViewRow In dgAjustes.Rows
-                If Not RowAjus.IsNewRow Then
-                    .AgregaAjuste(IDProducto(RowAjus.Cells("colProductoAjuste").Value), RowAjus.Cells("colLitrosAjuste").Value)
-                End If
-            Next
-
-            ' rdo holds either the service's reply or the exception message, and it is shown the
-            ' same way in both cases.
             Try
+                ' In every loop, IsNewRow skips the editing placeholder row, which has no values.
+                For Each RowCom As DataGridViewRow In dgRecepciones.Rows
+                    If Not RowCom.IsNewRow Then
+                        ' The cell values go in as the grid holds them, which is strings from the
+                        ' loaders or whatever the user typed. The 0 and True are fixed for every
+                        ' purchase.
+                        .AgregarCompra(RowCom.Cells("colFactura").Value, IDProducto(RowCom.Cells("colProducto").Value), RowCom.Cells("colProducto").Value, RowCom.Cells("colLitros").Value, RowCom.Cells("colTurno").Value, RowCom.Cells("colAumento").Value, RowCom.Cells("colFolio").Value, 0, True)
+                    End If
+                Next
+                For Each RowVta As DataGridViewRow In dgVentas.Rows
+                    If Not RowVta.IsNewRow Then
+                        .AgregarVenta(IDProducto(RowVta.Cells("colProductoVenta").Value), RowVta.Cells("colProductoVenta").Value, RowVta.Cells("colLitrosVenta").Value)
+                    End If
+                Next
+                For Each RowDev As DataGridViewRow In dgDevoluciones.Rows
+                    If Not RowDev.IsNewRow Then
+                        .AgregarDevolucion(IDProducto(RowDev.Cells("colProductoDev").Value), RowDev.Cells("colProductoDev").Value, RowDev.Cells("colLitrosDev").Value, RowDev.Cells("colPeticion").Value)
+                    End If
+                Next
+                For Each RowInv As DataGridViewRow In dgInventario.Rows
+                    If Not RowInv.IsNewRow Then
+                        .AgregarInventario(RowInv.Cells("colTanque").Value, IDProducto(RowInv.Cells("colProductoInv").Value), RowInv.Cells("colProductoInv").Value, RowInv.Cells("colLitrosInv").Value)
+                    End If
+                Next
+                For Each RowTot As DataGridViewRow In dgTotalizador.Rows
+                    If Not RowTot.IsNewRow Then
+                        .AgregarTotalizador(IDProducto(RowTot.Cells("colProductoTot").Value), RowTot.Cells("colProductoTot").Value, RowTot.Cells("colLitrosTot").Value)
+                    End If
+                Next
+                For Each RowCo As DataGridViewRow In dgCompras.Rows
+                    If Not RowCo.IsNewRow Then
+                        .AgregarRecepcionCompra(IDProducto(RowCo.Cells("colProductoCom").Value), RowCo.Cells("colProductoCom").Value, RowCo.Cells("colLitrosCom").Value, RowCo.Cells("colLitrosSig").Value)
+                    End If
+                Next
+                ' Aditivos and lubricantes are only sent when Unidades has text. Pesos is passed as
+                ' typed, even if it is empty.
+                If Not txtUnidadesAditivos.Text = "" Then
+                    .AgregarAditivosLubricantes(txtUnidadesAditivos.Text, txtPesosAditivos.Text, clsCreaEstadistica.Tipos.Aditivos)
+                End If
+                If Not txtUnidadesLubricantes.Text = "" Then
+                    .AgregarAditivosLubricantes(txtUnidadesLubricantes.Text, txtPesosLubricantes.Text, clsCreaEstadistica.Tipos.Lubricantes)
+                End If
+                For Each RowAjus As DataGridViewRow In dgAjustes.Rows
+                    If Not RowAjus.IsNewRow Then
+                        .AgregaAjuste(IDProducto(RowAjus.Cells("colProductoAjuste").Value), RowAjus.Cells("colLitrosAjuste").Value)
+                    End If
+                Next
+
+                ' rdo holds either the service's reply or the exception message, and it is shown the
+                ' same way in both cases. The stored statistic for the consulted date and station is
+                ' removed only once the new one is built, just before it is sent, so the save replaces
+                ' the whole record instead of merging with it, and a value that fails to build leaves
+                ' it stored. It uses ValorFecha and ValorEstacion, the values captured when the data
+                ' was consulted.
+                ws.EliminaEstadistica(Format(ValorFecha, "yyyyMMdd"), ValorEstacion)
                 rdo = ws.GuardaEstadistica(.ObtenerClase())
             Catch ex As Exception
                 rdo = ex.Message
@@ -415,9 +415,15 @@ Public Class frmCorreccion
     End Sub
 
     ''' <summary>
-    ''' This closes the wait dialog opened in Button2_Click, which lets ShowDialog return.
+    ''' This closes the wait dialog opened in Button2_Click, which lets ShowDialog return. A failed
+    ''' fetch shows its error and ends the dialog with Cancel, so the grids stay locked.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            frm.DialogResult = Windows.Forms.DialogResult.Cancel
+            MessageBox.Show(e.Error.Message, "Correccion", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         frm.Cerrar()
     End Sub
 

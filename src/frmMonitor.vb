@@ -103,6 +103,8 @@ Public Class frmMonitor
     ''' entries, so the station list must not change.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        ' A failed service call is shown; the stations read before it are still placed.
+        If e.Error IsNot Nothing Then MessageBox.Show(e.Error.Message, "Monitor", MessageBoxButtons.OK, MessageBoxIcon.Error)
         For Each estacion In InformacionEstaciones
             ' Stations with a zone other than 1, 2, 3 or 5 are not shown.
             Select Case estacion.Zona
@@ -174,6 +176,8 @@ Public Class frmMonitor
     End Sub
 
     Private Sub BackgroundWorker2_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker2.RunWorkerCompleted
+        ' A failed service call is shown; stations it didn't reach keep their counts and month.
+        If e.Error IsNot Nothing Then MessageBox.Show(e.Error.Message, "Monitor", MessageBoxButtons.OK, MessageBoxIcon.Error)
         For Each estacion In InformacionEstaciones
             Select Case estacion.Zona
                 Case 1 'Zona Norte

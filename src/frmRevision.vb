@@ -147,36 +147,36 @@ Public Class frmRevision
                         Case wsEstadistica.TipoAlerta.Igual
 
                             If row.Cells(a.Columna).Value = a.Valor Then
-                                row.Cells(a.Columna).Style.BackColor = Color.FromName(a.BackColor)
-                                row.Cells(a.Columna).Style.ForeColor = Color.FromName(a.ForeColor)
+                                row.Cells(a.Columna).Style.BackColor = ColorTranslator.FromHtml(a.BackColor)
+                                row.Cells(a.Columna).Style.ForeColor = ColorTranslator.FromHtml(a.ForeColor)
                             End If
 
                         Case wsEstadistica.TipoAlerta.Mayor
 
                             If row.Cells(a.Columna).Value > a.Valor Then
-                                row.Cells(a.Columna).Style.BackColor = Color.FromName(a.BackColor)
-                                row.Cells(a.Columna).Style.ForeColor = Color.FromName(a.ForeColor)
+                                row.Cells(a.Columna).Style.BackColor = ColorTranslator.FromHtml(a.BackColor)
+                                row.Cells(a.Columna).Style.ForeColor = ColorTranslator.FromHtml(a.ForeColor)
                             End If
 
                         Case wsEstadistica.TipoAlerta.Menor
 
                             If row.Cells(a.Columna).Value < a.Valor Then
-                                row.Cells(a.Columna).Style.BackColor = Color.FromName(a.BackColor)
-                                row.Cells(a.Columna).Style.ForeColor = Color.FromName(a.ForeColor)
+                                row.Cells(a.Columna).Style.BackColor = ColorTranslator.FromHtml(a.BackColor)
+                                row.Cells(a.Columna).Style.ForeColor = ColorTranslator.FromHtml(a.ForeColor)
                             End If
 
                         Case wsEstadistica.TipoAlerta.MayorIgual
 
                             If row.Cells(a.Columna).Value >= a.Valor Then
-                                row.Cells(a.Columna).Style.BackColor = Color.FromName(a.BackColor)
-                                row.Cells(a.Columna).Style.ForeColor = Color.FromName(a.ForeColor)
+                                row.Cells(a.Columna).Style.BackColor = ColorTranslator.FromHtml(a.BackColor)
+                                row.Cells(a.Columna).Style.ForeColor = ColorTranslator.FromHtml(a.ForeColor)
                             End If
 
                         Case wsEstadistica.TipoAlerta.MenorIgual
 
                             If row.Cells(a.Columna).Value <= a.Valor Then
-                                row.Cells(a.Columna).Style.BackColor = Color.FromName(a.BackColor)
-                                row.Cells(a.Columna).Style.ForeColor = Color.FromName(a.ForeColor)
+                                row.Cells(a.Columna).Style.BackColor = ColorTranslator.FromHtml(a.BackColor)
+                                row.Cells(a.Columna).Style.ForeColor = ColorTranslator.FromHtml(a.ForeColor)
                             End If
                     End Select
 
@@ -302,10 +302,16 @@ Public Class frmRevision
 
     ''' <summary>
     ''' This runs on the UI thread, so binding here is allowed. Closing frm releases the ShowDialog
-    ''' in Button1_Click.
+    ''' in Button1_Click. A failed query left no table: the grid stays empty, the error is shown and
+    ''' the dialog ends with Cancel.
     ''' </summary>
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As System.Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
         Me.RgGrid1.BindData(Nothing, Nothing)
+        If e.Error IsNot Nothing Then
+            frm.DialogResult = DialogResult.Cancel
+            MessageBox.Show(e.Error.Message, "Revision", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         Me.RgGrid1.BindData(ds.Tables(0), "Datos")
         frm.Cerrar()
     End Sub

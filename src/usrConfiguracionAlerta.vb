@@ -9,9 +9,9 @@ Public Class usrConfiguracionAlerta
             With _Alerta_Copy
                 ' Columna always comes from the alerta last passed to the setter.
                 .Columna = _Alerta.Columna
-                .BackColor = Me.PictureBox1.BackColor.Name
+                .BackColor = ColorTranslator.ToHtml(Me.PictureBox1.BackColor)
                 ' PictureBox2 shows the text colour through its own background.
-                .ForeColor = Me.PictureBox2.BackColor.Name
+                .ForeColor = ColorTranslator.ToHtml(Me.PictureBox2.BackColor)
                 .Tipo = Me.ComboBox1.SelectedValue
                 .strTipo = Me.ComboBox1.Text
                 .Valor = Me.TextBox1.Text
@@ -25,8 +25,8 @@ Public Class usrConfiguracionAlerta
             ' before an alerta is assigned.
             Me.ComboBox1.SelectedValue = value.Tipo
             Me.TextBox1.Text = value.Valor
-            Me.PictureBox1.BackColor = Color.FromName(value.BackColor)
-            Me.PictureBox2.BackColor = Color.FromName(value.ForeColor)
+            Me.PictureBox1.BackColor = ColorTranslator.FromHtml(value.BackColor)
+            Me.PictureBox2.BackColor = ColorTranslator.FromHtml(value.ForeColor)
         End Set
     End Property
 

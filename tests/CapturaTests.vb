@@ -75,4 +75,19 @@ Public Class CapturaTests
         Assert.Equal({"5110.50", "11850.25", "3950.00"}, Xml.SelectNodes("/clsEstadistica/Ventas/clsVentas/Litros").Cast(Of Xml.XmlNode).Select(Function(n) n.InnerText))
         Assert.Equal("1140.00", Xml.SelectSingleNode("/clsEstadistica/Lubricantes/Pesos").InnerText)
     End Sub
+
+    <Fact>
+    Sub Consultar_SinBase_AvisaYBloqueaLaCaptura()
+        Dim f = Consultar(#12/10/2026#)
+        Dim Anterior = Procesos
+        Try
+            Procesos = New clsProcesos(IO.Path.Combine(IO.Path.GetTempPath, "no-existe.txt"))
+            Dim Textos = Responder(Sub() f.Button2.PerformClick())
+            Assert.Single(Textos)
+            Assert.False(f.dgVentas.Enabled)
+        Finally
+            Procesos = Anterior
+            f.Close()
+        End Try
+    End Sub
 End Class

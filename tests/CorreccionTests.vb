@@ -26,6 +26,28 @@ Public Class CorreccionTests
             f.Button2.PerformClick()
             Assert.Equal({"7100.5"}, Columna(f.dgVentas, 1))
             Assert.Equal({0D, 0D, 0D}, ws.ObtenerEstadistica("20261201", 201).Ajustes.Select(Function(a) a.Ajuste))
+
+            ' Litres that can't be read fail the save, and the stored day stays as it was.
+            f.dgVentas.Rows(0).Cells(1).Value = "siete mil"
+            Textos = Responder(Sub() f.Button1.PerformClick())
+            Assert.DoesNotContain("guardada", Textos.Last)
+            Assert.Equal({7100.5D}, ws.ObtenerEstadistica("20261201", 201).Ventas.Select(Function(v) v.Litros))
+        End Using
+    End Sub
+
+    <Fact>
+    Sub Consultar_SinServicio_AvisaYNoDesbloquea()
+        Using f As New frmCorreccion
+            f.Show()
+            f.ComboBox1.SelectedValue = 201
+            Try
+                ws.Url = "http://localhost:9/wsEstadistica.asmx"
+                Dim Textos = Responder(Sub() f.Button2.PerformClick())
+                Assert.Single(Textos)
+                Assert.False(f.dgVentas.Enabled)
+            Finally
+                UsarServicioLocal()
+            End Try
         End Using
     End Sub
 End Class

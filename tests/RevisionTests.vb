@@ -52,4 +52,19 @@ Public Class RevisionTests
             Assert.True(Filas.All(Function(r) r.Visible))
         End Using
     End Sub
+
+    <Fact>
+    Sub Consultar_SinServicio_AvisaYDejaLaTablaVacia()
+        Using f As New frmRevision
+            f.Show()
+            Try
+                ws.Url = "http://localhost:9/wsEstadistica.asmx"
+                Dim Textos = Responder(Sub() f.Button1.PerformClick())
+                Assert.Single(Textos)
+                Assert.Equal(0, f.RgGrid1.Rows.Count)
+            Finally
+                UsarServicioLocal()
+            End Try
+        End Using
+    End Sub
 End Class
