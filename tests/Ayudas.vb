@@ -44,6 +44,23 @@ Module Ayudas
     End Function
 
     ''' <summary>
+    ''' An address where no service answers.
+    ''' </summary>
+    Friend Const UrlSinServicio = "http://localhost:9/wsEstadistica.asmx"
+
+    ''' <summary>
+    ''' As Responder, with the program's proxy pointed where no service answers while Accion runs.
+    ''' </summary>
+    Function ResponderSinServicio(ByVal Accion As Action) As List(Of String)
+        ws.Url = UrlSinServicio
+        Try
+            Return Responder(Accion)
+        Finally
+            UsarServicioLocal()
+        End Try
+    End Function
+
+    ''' <summary>
     ''' Runs a private member of the program's own code, as its event would.
     ''' </summary>
     Function Llamar(ByVal Objeto As Object, ByVal Nombre As String, ParamArray Args() As Object) As Object

@@ -40,14 +40,8 @@ Public Class CorreccionTests
         Using f As New frmCorreccion
             f.Show()
             f.ComboBox1.SelectedValue = 201
-            Try
-                ws.Url = "http://localhost:9/wsEstadistica.asmx"
-                Dim Textos = Responder(Sub() f.Button2.PerformClick())
-                Assert.Single(Textos)
-                Assert.False(f.dgVentas.Enabled)
-            Finally
-                UsarServicioLocal()
-            End Try
+            Assert.Single(ResponderSinServicio(Sub() f.Button2.PerformClick()))
+            Assert.False(f.dgVentas.Enabled)
         End Using
     End Sub
 End Class

@@ -20,7 +20,7 @@ Public Class InicioTests
     Sub Inicia_SinServicio_QuedaSinConexionYEmpresaVacia()
         Dim Url = ws.Url
         Try
-            ws.Url = "http://localhost:9/wsEstadistica.asmx"
+            ws.Url = UrlSinServicio
             Empresa = New wsEstadistica.Empresa
             ModGlobal.Inicia()
             Assert.False(Conexion)

@@ -50,7 +50,7 @@ Public Class MonitorTests
     <Fact>
     Sub Monitor_SinServicio_AvisaAlCargarYAlCambiarDeMes()
         Dim Terminado = False
-        Dim SinServicio As New wsEstadistica.wsEstadistica With {.Url = "http://localhost:9/wsEstadistica.asmx"}
+        Dim SinServicio As New wsEstadistica.wsEstadistica With {.Url = UrlSinServicio}
         Using f As New frmMonitor With {.ws = SinServicio, .Estaciones = ws.ObtenerEstaciones(strUsuario)}
             AddHandler f.Termino, Sub() Terminado = True
             Dim Textos = Responder(Sub()

@@ -57,14 +57,8 @@ Public Class RevisionTests
     Sub Consultar_SinServicio_AvisaYDejaLaTablaVacia()
         Using f As New frmRevision
             f.Show()
-            Try
-                ws.Url = "http://localhost:9/wsEstadistica.asmx"
-                Dim Textos = Responder(Sub() f.Button1.PerformClick())
-                Assert.Single(Textos)
-                Assert.Equal(0, f.RgGrid1.Rows.Count)
-            Finally
-                UsarServicioLocal()
-            End Try
+            Assert.Single(ResponderSinServicio(Sub() f.Button1.PerformClick()))
+            Assert.Equal(0, f.RgGrid1.Rows.Count)
         End Using
     End Sub
 End Class
