@@ -180,6 +180,90 @@ Namespace wsEstadistica
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.34209")>  _
     Public Delegate Sub EstaActivoCompletedEventHandler(ByVal sender As Object, ByVal e As EstaActivoCompletedEventArgs)
     
+    ''' <summary>
+    ''' Arguments for the asynchronous EstaActivo completion. Result must only be read after Error
+    ''' and Cancelled are checked.
+    ''' </summary>
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.34209"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class EstaActivoCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        ''' <summary>
+        ''' Friend, so only code in this assembly can build these arguments. Event handlers receive
+        ''' them and never create them.
+        ''' </summary>
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            ' The array reference is stored as is, not copied. Later changes to that array by
+            ' whoever passed it show through Result.
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As Boolean
+            Get
+                ' Reading Result is where a failed or cancelled call surfaces.
+                ' RaiseExceptionIfNecessary throws InvalidOperationException when Cancelled is
+                ' set, and a TargetInvocationException wrapping Error when the call failed. A
+                ' Completed handler must check Error and Cancelled before it reads Result.
+                Me.RaiseExceptionIfNecessary
+                ' The single return value of the web method is at index 0. CType from Object
+                ' unboxes it to Boolean, and a Nothing there converts to False, so False can't be
+                ' told apart from an empty slot.
+                Return CType(Me.results(0),Boolean)
+            End Get
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.34209"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class ObtenerPermisosEspecialesCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As PermisosEspeciales
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' Same throwing rule as the other Result properties. A Nothing in slot 0 comes
+                ' back as Nothing, so check for it before reading Permisos.
+                Return CType(Me.results(0),PermisosEspeciales)
+            End Get
+        End Property
+    End Class
+    
+    <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.34209"),  _
+     System.Diagnostics.DebuggerStepThroughAttribute(),  _
+     System.ComponentModel.DesignerCategoryAttribute("code")>  _
+    Public Class GuardaEstadisticaCompletedEventArgs
+        Inherits System.ComponentModel.AsyncCompletedEventArgs
+        
+        Private results() As Object
+        
+        Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+            MyBase.New(exception, cancelled, userState)
+            Me.results = results
+        End Sub
+        
+        Public ReadOnly Property Result() As String
+            Get
+                Me.RaiseExceptionIfNecessary
+                ' A Nothing in slot 0 converts to Nothing, not to an empty string. Callers that
+                ' compare or parse the text need to test for it first.
+                Return CType(Me.results(0),String)
+            End Get
+        End Property
+    End Class
+    
     <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.0.30319.34209")>  _
     Public Delegate Sub CapturaHoyCompletedEventHandler(ByVal sender As Object, ByVal e As CapturaHoyCompletedEventArgs)
     
