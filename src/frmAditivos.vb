@@ -79,7 +79,7 @@ Public Class frmAditivos
         ComboBox1.DisplayMember = "Valor"
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim dt As New DataTable
 
         ' CInt would throw on an empty or non-numeric year, so such a year is only pointed out.

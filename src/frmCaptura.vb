@@ -1,12 +1,12 @@
 Imports System.Xml
 
 Public Class frmCaptura
-    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgRecepciones.KeyDown
+    Private Sub dgRecepciones_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgRecepciones.KeyDown
         If e.KeyCode = Keys.Delete Then
             Try
                 ' Only the first selected cell's row is removed. With no selection, or on the
                 ' new-row placeholder, RemoveAt throws and the exception is discarded.
-                If MessageBox.Show("Desea eliminar la fila seleccionada?", "Elimina Fila", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = MsgBoxResult.Yes Then dgRecepciones.Rows.RemoveAt(dgRecepciones.SelectedCells(0).RowIndex)
+                If MessageBox.Show("Desea eliminar la fila seleccionada?", "Elimina Fila", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then dgRecepciones.Rows.RemoveAt(dgRecepciones.SelectedCells(0).RowIndex)
             Catch ex As Exception
 
             End Try
@@ -17,9 +17,8 @@ Public Class frmCaptura
     Public Event CapturaGuardada(ByVal CancelarCierre As Boolean)
     Private Sub Guardar()
         Dim strMensaje As String = ""
-        ' Err here is the form's Boolean field, not the VB Err object. It is cleared so the value
-        ' raised afterwards reflects only this save.
-        Err = False
+        ' ErrorAlGuardar is cleared so the value raised afterwards reflects only this save.
+        ErrorAlGuardar = False
         If ModGlobal.Conexion Then
             'Enviamos a Guardar Usando el Servicio            
             Dim ObjGuarda As New clsCreaEstadistica(txtNoEstacion.Text, txtNombreEstacion.Text, dtFecha.Value, dtFecha.Value, txtResponsable.Text, dtFecha.Value, txtComentarios.Text)
@@ -74,12 +73,12 @@ Public Class frmCaptura
                 Next
 
                 Try
-                    ' Err is set only when the call throws. Whatever text the service returns is
-                    ' shown, even if it reports a problem.
+                    ' ErrorAlGuardar is set only when the call throws. Whatever text the service
+                    ' returns is shown, even if it reports a problem.
                     strMensaje = ws.GuardaEstadistica(.ObtenerClase)
                 Catch ex As Exception
                     strMensaje = ex.Message
-                    Err = True
+                    ErrorAlGuardar = True
                 End Try
 
             End With
@@ -146,11 +145,11 @@ Public Class frmCaptura
                         strMensaje = "Se a guardado correctamente el archivo " & SaveFileDialog1.FileName
                     Else
                         ' A cancelled dialog counts as a failed save.
-                        Err = True
+                        ErrorAlGuardar = True
                     End If
                 Catch ex As Exception
                     strMensaje = ex.Message
-                    Err = True
+                    ErrorAlGuardar = True
                 End Try
 
             End With
@@ -179,9 +178,9 @@ Public Class frmCaptura
         ' Nothing in this form enforces the one-capture-per-day rule stated here.
         If MessageBox.Show("Esta seguro que desea enviar esta informacion?, recuerde que solo puede enviar una captura al dia", "Captura", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Guardar()
-            ' Err is True when the service call threw, the file write failed, or the save dialog
-            ' was cancelled. Listeners get it as CancelarCierre.
-            RaiseEvent CapturaGuardada(Err)
+            ' ErrorAlGuardar is True when the service call threw, the file write failed, or the save
+            ' dialog was cancelled. Listeners get it as CancelarCierre.
+            RaiseEvent CapturaGuardada(ErrorAlGuardar)
 
         End If
     End Sub
@@ -194,7 +193,7 @@ Public Class frmCaptura
         Deshabilitar()
     End Sub
 
-    Private Err As Boolean
+    Private ErrorAlGuardar As Boolean
     Private dtTotalizadores As DataTable
     Private dtCondensados As DataTable
     Private dtCompras As DataTable

@@ -1,7 +1,7 @@
 Public Class frmCorreccion
     Public Event CapturaGuardada(ByVal CancelarCierre As Boolean)
 
-    Private Err As Boolean
+    Private ErrorAlGuardar As Boolean
 
     Private dtTotalizadores, dtCondensados, dtCompras, dtInventarios, dtAjustes, dtRecepcionesDiaSig As DataTable
     Private dtDevoluciones As DataTable
@@ -13,7 +13,7 @@ Public Class frmCorreccion
 
     Private Est1 As wsEstadistica.clsEstadistica
 
-    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgRecepciones.KeyDown
+    Private Sub dgRecepciones_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgRecepciones.KeyDown
         If e.KeyCode = Keys.Delete Then
             Try
                 If MessageBox.Show("Desea eliminar la fila seleccionada?", "Elimina Fila", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
@@ -30,7 +30,7 @@ Public Class frmCorreccion
     Private Sub Guardar()
         Dim rdo As String = ""
 
-        Err = False
+        ErrorAlGuardar = False
 
         ' ComboBox1 and dtFecha are read here rather than ValorEstacion and ValorFecha. They still
         ' match because Habilitar disables both controls while the data is being edited.
@@ -95,7 +95,7 @@ Public Class frmCorreccion
                 rdo = ws.GuardaEstadistica(.ObtenerClase())
             Catch ex As Exception
                 rdo = ex.Message
-                Err = True
+                ErrorAlGuardar = True
             End Try
         End With
 
@@ -128,7 +128,7 @@ Public Class frmCorreccion
         End If
     End Sub
 
-    Private Sub frmCaptura_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmCorreccion_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dt As DataTable
 
         ' Only the stations returned for strUsuario are listed. NoEstacion becomes SelectedValue
