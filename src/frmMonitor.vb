@@ -11,7 +11,7 @@ Public Class frmMonitor
     Public Event Termino()
     Public Property Estaciones As wsEstadistica.clsEstacionEstadistica()
     Public Property ws As wsEstadistica.wsEstadistica
-    Private AnioSelecionado As Integer
+    Private AnioSeleccionado As Integer
     Private MesSeleccionado As Integer
     Private frm As New frmWait
 
@@ -22,38 +22,38 @@ Public Class frmMonitor
         ctrZonaCentro.Titulo = "Zona Centro"
         ctrZonaGolfo.Titulo = "Zona Golfo"
         ctrZonaPeninsular.Titulo = "Zona Peninsular"
-        AnioSelecionado = Now.Year
+        AnioSeleccionado = Now.Year
         MesSeleccionado = Now.Month
-        ctrCalendario.year = AnioSelecionado
+        ctrCalendario.year = AnioSeleccionado
         ctrCalendario.Mes = MesSeleccionado
         BackgroundWorker1.RunWorkerAsync()
     End Sub
     Private Function NombreMes(ByVal Mes As Integer) As String
         ' Mes runs 1 to 12; any other value falls through to "Desconocido".
-        Select Case (Mes - 1)
-            Case 0
-                Return "ENERO"
+        Select Case Mes
             Case 1
-                Return "FEBRERO"
+                Return "ENERO"
             Case 2
-                Return "MARZO"
+                Return "FEBRERO"
             Case 3
-                Return "ABRIL"
+                Return "MARZO"
             Case 4
-                Return "MAYO"
+                Return "ABRIL"
             Case 5
-                Return "JUNIO"
+                Return "MAYO"
             Case 6
-                Return "JULIO"
+                Return "JUNIO"
             Case 7
-                Return "AGOSTO"
+                Return "JULIO"
             Case 8
-                Return "SEPTIEMBRE"
+                Return "AGOSTO"
             Case 9
-                Return "OCTUBRE"
+                Return "SEPTIEMBRE"
             Case 10
-                Return "NOVIEMBRE"
+                Return "OCTUBRE"
             Case 11
+                Return "NOVIEMBRE"
+            Case 12
                 Return "DICIEMBRE"
         End Select
         Return "Desconocido"
@@ -64,7 +64,7 @@ Public Class frmMonitor
         ctrCalendario.Reinicia_Dia()
         ' Station labels carry an "ES" prefix that is stripped to get the number, e.g. "ES12"
         ' gives 12; CInt throws if anything else remains.
-        For Each f In ws.DiasFaltantes(CInt(sender.Estacion.Replace("ES", "")), MesSeleccionado, AnioSelecionado)
+        For Each f In ws.DiasFaltantes(CInt(sender.Estacion.Replace("ES", "")), MesSeleccionado, AnioSeleccionado)
             ' Reduces each returned value to its date at midnight, dropping any time part.
             ctrCalendario.Asigna_Dia(CDate(Format(CDate(f), "yyyy-MM-dd")), False)
         Next
@@ -84,14 +84,14 @@ Public Class frmMonitor
                 .Zona = estacion.Zona
                 ' Period key is year then two-digit month, e.g. 2024 and 3 give "202403"; without
                 ' PadLeft it would be "20243".
-                .Captura = ws.CapturasMes(estacion.NoEstacion, AnioSelecionado & MesSeleccionado.ToString.PadLeft(2, "0"c))
+                .Captura = ws.CapturasMes(estacion.NoEstacion, AnioSeleccionado & MesSeleccionado.ToString.PadLeft(2, "0"c))
                 ' For the current month only days through yesterday are due, e.g. on the 15th
                 ' Total is 14 and on the 1st it is 0.
-                If MesSeleccionado = Now.Month And Now.Year = AnioSelecionado Then
+                If MesSeleccionado = Now.Month And Now.Year = AnioSeleccionado Then
                     .Total = Now.Day - 1
                 Else
                     ' Any other month counts every day, e.g. February 2024 gives 29.
-                    .Total = DateTime.DaysInMonth(AnioSelecionado, MesSeleccionado)
+                    .Total = DateTime.DaysInMonth(AnioSeleccionado, MesSeleccionado)
                 End If
             End With
             InformacionEstaciones.Add(info)
@@ -141,21 +141,19 @@ Public Class frmMonitor
         RaiseEvent Termino()
     End Sub
     Private Sub Monitor_CambioAnio(ByVal Anio As Integer) Handles Monitor.CambioAnio
-        AnioSelecionado = Anio
+        AnioSeleccionado = Anio
         frm.Texto = "Consultando..."
         ' The worker is started before ShowDialog because ShowDialog does not return until the
         ' completion handler closes the wait form. The modal form also blocks another change while
         ' the worker is busy.
         BackgroundWorker2.RunWorkerAsync()
-        If frm.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-        End If
+        frm.ShowDialog()
     End Sub
     Private Sub Monitor_CambioMes(ByVal Mes As Integer) Handles Monitor.CambioMes
         MesSeleccionado = Mes
         frm.Texto = "Consultando..."
         BackgroundWorker2.RunWorkerAsync()
-        If frm.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-        End If
+        frm.ShowDialog()
     End Sub
     Private Sub BackgroundWorker2_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         InformacionEstaciones.Clear()
@@ -164,11 +162,11 @@ Public Class frmMonitor
             With info
                 .NoEstacion = estacion.NoEstacion
                 .Zona = estacion.Zona
-                .Captura = ws.CapturasMes(estacion.NoEstacion, AnioSelecionado & MesSeleccionado.ToString.PadLeft(2, "0"c))
-                If MesSeleccionado = Now.Month And Now.Year = AnioSelecionado Then
+                .Captura = ws.CapturasMes(estacion.NoEstacion, AnioSeleccionado & MesSeleccionado.ToString.PadLeft(2, "0"c))
+                If MesSeleccionado = Now.Month And Now.Year = AnioSeleccionado Then
                     .Total = Now.Day - 1
                 Else
-                    .Total = DateTime.DaysInMonth(AnioSelecionado, MesSeleccionado)
+                    .Total = DateTime.DaysInMonth(AnioSeleccionado, MesSeleccionado)
                 End If
             End With
             InformacionEstaciones.Add(info)
@@ -191,7 +189,7 @@ Public Class frmMonitor
             End Select
         Next
         ' The calendar takes the new month and year only after the counts are refreshed.
-        ctrCalendario.year = AnioSelecionado
+        ctrCalendario.year = AnioSeleccionado
         ctrCalendario.Mes = MesSeleccionado
         frm.Cerrar()
     End Sub
