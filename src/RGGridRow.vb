@@ -54,7 +54,6 @@ Public Class RGGridRow
             Dim backBrush As System.Drawing.Brush = New SolidBrush(grid.DefaultCellStyle.BackColor)
             Dim hintBrush As System.Drawing.Brush = New SolidBrush(Color.FromKnownColor(KnownColor.GradientActiveCaption))
             Dim columnsWidth As Integer = grid.Columns.GetColumnsWidth(DataGridViewElementStates.Displayed)
-            Dim rowRect As Rectangle = grid.GetRowDisplayRectangle(Me.Index, True)
 
             ' Offsets subtract the horizontal scroll so the header drawing moves with the cells.
             ' The width covers only the displayed columns.

@@ -81,10 +81,10 @@ Public Class UCalendar
         Me.base.Controls.Clear()
 
         Dim dom As New Label()
-        Dim luna As New Label()
+        Dim lun As New Label()
         Dim mart As New Label()
         Dim mierc As New Label()
-        Dim juef As New Label()
+        Dim juev As New Label()
         Dim viern As New Label()
         Dim sab As New Label()
 
@@ -99,7 +99,7 @@ Public Class UCalendar
         End With
 
         'Lunes
-        With luna
+        With lun
             .Text = "Lunes"
             .TextAlign = ContentAlignment.MiddleCenter
             .Dock = DockStyle.Fill
@@ -130,7 +130,7 @@ Public Class UCalendar
         End With
 
         'Jueves
-        With juef
+        With juev
             .Text = "Jueves"
             .TextAlign = ContentAlignment.MiddleCenter
             .Dock = DockStyle.Fill
@@ -165,10 +165,10 @@ Public Class UCalendar
 
         With Me.base
             .Controls.Add(dom, 0, 0)
-            .Controls.Add(luna, 1, 0)
+            .Controls.Add(lun, 1, 0)
             .Controls.Add(mart, 2, 0)
             .Controls.Add(mierc, 3, 0)
-            .Controls.Add(juef, 4, 0)
+            .Controls.Add(juev, 4, 0)
             .Controls.Add(viern, 5, 0)
             .Controls.Add(sab, 6, 0)
         End With

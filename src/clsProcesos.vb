@@ -58,7 +58,7 @@ Public Class clsProcesos
     End Function
 
     Public Function Condensados(ByVal Fecha As Date) As DataTable
-        Dim DT As New DataSet
+        Dim DS As New DataSet
 
         With SQL
             .TipoEjecucion = clsSQL.TiposEjecucion.Procedimiento
@@ -66,10 +66,10 @@ Public Class clsProcesos
             .LimpiarParametros()
             .AgregarParametro("Fecha", clsSQL.TipoDato.Fecha, Fecha)
 
-            DT = .ObtieneDataSet(30)
+            DS = .ObtieneDataSet(30)
         End With
 
-        Return DT.Tables(0)
+        Return DS.Tables(0)
     End Function
 
     Public Function Compras(ByVal Fecha As Date) As DataTable

@@ -26,22 +26,22 @@ Public Class ctrBotonEstacion
             ' Pads single digits, so 7 shows as "07".
             lblCapturas.Text = value.ToString.PadLeft(2, "0")
             Dim Total As Integer
-            Dim Delta As Integer
+            Dim Capturadas As Integer
             ' The gap is taken from the total already shown, so Totales must be set before
             ' Capturas or the icon reflects the previous total. Text that is not a number counts
             ' as 0.
             Try : Total = lblTotal.Text : Catch ex As Exception : Total = 0 : End Try
-            Try : Delta = lblCapturas.Text : Catch ex As Exception : Delta = 0 : End Try
+            Try : Capturadas = lblCapturas.Text : Catch ex As Exception : Capturadas = 0 : End Try
 
             ' Gap of 6 or more shows close_delete, exactly 5 shows attention, under 5 (also
             ' negative) shows check; with total 30, captures 24, 25 and 26 give each icon.
-            If Total - Delta > 5 Then
+            If Total - Capturadas > 5 Then
                 PictureBox1.Image = My.Resources.close_delete
             End If
-            If Total - Delta = 5 Then
+            If Total - Capturadas = 5 Then
                 PictureBox1.Image = My.Resources.attention
             End If
-            If Total - Delta < 5 Then
+            If Total - Capturadas < 5 Then
                 PictureBox1.Image = My.Resources.check
             End If
 
