@@ -105,18 +105,18 @@ Public Class RGPivotTable
         Next
 
         'Lleno el Datagrid-Temp
-        Dim siguiente_i As String = ""
+        Dim grupo_actual As String = ""
 
 
         ' A new block starts only when the group value differs from the previous row's. Rows must
         ' arrive ordered by ColumnaGrupo, or a returning group gets a second block.
         For Each row_original As DataRow In DataSource.Rows
 
-            If Not siguiente_i = row_original.Item(ColumnaGrupo) Then
+            If Not grupo_actual = row_original.Item(ColumnaGrupo) Then
 
-                siguiente_i = row_original.Item(ColumnaGrupo)
+                grupo_actual = row_original.Item(ColumnaGrupo)
                 Dim newrow = datatemp.NewRow
-                newrow.Item(0) = siguiente_i
+                newrow.Item(0) = grupo_actual
                 datatemp.Rows.Add(newrow)
 
                 ' After the header row holding the group value, each kept column gets a row
@@ -145,7 +145,7 @@ Public Class RGPivotTable
                                     Exit For
                                 End If
                             Else
-                                If fila.Item(0) = siguiente_i Then
+                                If fila.Item(0) = grupo_actual Then
                                     ocurrio = True
                                 Else
                                     ocurrio = False

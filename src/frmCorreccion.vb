@@ -11,7 +11,7 @@ Public Class frmCorreccion
 
     Private frm As New frmWait
 
-    Private Est1 As wsEstadistica.clsEstadistica
+    Private EstConsultada As wsEstadistica.clsEstadistica
 
     Private Sub dgRecepciones_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles dgRecepciones.KeyDown
         If e.KeyCode = Keys.Delete Then
@@ -142,8 +142,8 @@ Public Class frmCorreccion
     End Sub
 
     Private Sub Principal()
-        txtComentarios.Text = Est1.Comentarios
-        txtResponsable.Text = Est1.Encargado
+        txtComentarios.Text = EstConsultada.Comentarios
+        txtResponsable.Text = EstConsultada.Encargado
     End Sub
 
     Private Sub Totalizadores()
@@ -343,44 +343,44 @@ Public Class frmCorreccion
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         BackgroundWorker1.ReportProgress(15)
 
-        ' Est1 must be assigned before ReportProgress(20), because that step calls Principal,
-        ' which reads it.
-        Est1 = ws.ObtenerEstadistica(Format(ValorFecha, "yyyyMMdd"), ValorEstacion)
+        ' EstConsultada must be assigned before ReportProgress(20), because that step calls
+        ' Principal, which reads it.
+        EstConsultada = ws.ObtenerEstadistica(Format(ValorFecha, "yyyyMMdd"), ValorEstacion)
 
         BackgroundWorker1.ReportProgress(20)
 
         dtCompras = New DataTable
-        dtCompras = ComprasWS(Est1)
+        dtCompras = ComprasWS(EstConsultada)
         BackgroundWorker1.ReportProgress(25)
         System.Threading.Thread.Sleep(1000)
 
         dtCondensados = New DataTable
-        dtCondensados = CondensadosWS(Est1)
+        dtCondensados = CondensadosWS(EstConsultada)
         BackgroundWorker1.ReportProgress(30)
         System.Threading.Thread.Sleep(1000)
 
         dtDevoluciones = New DataTable
-        dtDevoluciones = DevolucionesWS(Est1)
+        dtDevoluciones = DevolucionesWS(EstConsultada)
         BackgroundWorker1.ReportProgress(40)
         System.Threading.Thread.Sleep(1000)
 
         dtInventarios = New DataTable
-        dtInventarios = InventariosWS(Est1)
+        dtInventarios = InventariosWS(EstConsultada)
         BackgroundWorker1.ReportProgress(55)
         System.Threading.Thread.Sleep(1000)
 
         dtTotalizadores = New DataTable
-        dtTotalizadores = TotalizadoresWS(Est1)
+        dtTotalizadores = TotalizadoresWS(EstConsultada)
         BackgroundWorker1.ReportProgress(70)
         System.Threading.Thread.Sleep(1000)
 
         dtRecepcionesDiaSig = New DataTable
-        dtRecepcionesDiaSig = RecepcionesDiaSigWS(Est1)
+        dtRecepcionesDiaSig = RecepcionesDiaSigWS(EstConsultada)
         BackgroundWorker1.ReportProgress(90)
         System.Threading.Thread.Sleep(1000)
 
         dtAjustes = New DataTable
-        dtAjustes = AjustesWS(Est1)
+        dtAjustes = AjustesWS(EstConsultada)
         BackgroundWorker1.ReportProgress(100)
         System.Threading.Thread.Sleep(1000)
     End Sub
